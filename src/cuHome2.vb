@@ -84,7 +84,7 @@ Public Class cuHome2
         End If
         If frmHome.cuRicette1.TubiDataGridView.Item(4, selectedP2).Value IsNot DBNull.Value Then 'Temperatura
             frmHome.cuEstrazione2.txtTemp.Text = frmHome.cuRicette1.TubiDataGridView.Item(4, selectedP2).Value
-            frmHome.cuEstrazione2.TextBox1.Text = frmHome.cuRicette1.TubiDataGridView.Item(4, selectedP1).Value
+            frmHome.cuEstrazione2.TextBox1.Text = frmHome.cuRicette1.TubiDataGridView.Item(4, selectedP2).Value
         Else
             frmHome.cuEstrazione2.txtTemp.Text = ""
         End If
@@ -124,8 +124,8 @@ Public Class cuHome2
             CoefficienteP2 = 1
         End If
 
-        If frmHome.cuRicette1.TubiDataGridView.Item(42, selectedP1).Value IsNot DBNull.Value Then
-            frmHome.cuEstrazione2.TextBox2.Text = frmHome.cuRicette1.TubiDataGridView.Item(42, selectedP1).Value
+        If frmHome.cuRicette1.TubiDataGridView.Item(42, selectedP2).Value IsNot DBNull.Value Then
+            frmHome.cuEstrazione2.TextBox2.Text = frmHome.cuRicette1.TubiDataGridView.Item(42, selectedP2).Value
         Else
             frmHome.cuEstrazione2.TextBox2.Text = 0
         End If
@@ -217,13 +217,13 @@ Public Class cuHome2
             CoefficienteP2 = 1
         End If
 
-        If frmHome.cuRicette1.TubiDataGridView.Item(40, selectedP1).Value IsNot DBNull.Value Then
-            frmHome.cuCollaudo2.TextBox1.Text = frmHome.cuRicette1.TubiDataGridView.Item(40, selectedP1).Value
+        If frmHome.cuRicette1.TubiDataGridView.Item(40, selectedP2).Value IsNot DBNull.Value Then
+            frmHome.cuCollaudo2.TextBox1.Text = frmHome.cuRicette1.TubiDataGridView.Item(40, selectedP2).Value
         Else
             frmHome.cuCollaudo2.TextBox1.Text = 0
         End If
-        If frmHome.cuRicette1.TubiDataGridView.Item(41, selectedP1).Value IsNot DBNull.Value Then
-            frmHome.cuCollaudo2.TextBox2.Text = frmHome.cuRicette1.TubiDataGridView.Item(41, selectedP1).Value
+        If frmHome.cuRicette1.TubiDataGridView.Item(41, selectedP2).Value IsNot DBNull.Value Then
+            frmHome.cuCollaudo2.TextBox2.Text = frmHome.cuRicette1.TubiDataGridView.Item(41, selectedP2).Value
         Else
             frmHome.cuCollaudo2.TextBox2.Text = 0
         End If

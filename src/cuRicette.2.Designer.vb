@@ -1036,8 +1036,8 @@ Partial Class cuRicette
         '
         'DataGridViewTextBoxColumn31
         '
-        Me.DataGridViewTextBoxColumn31.DataPropertyName = "Estrazione_P2"
-        Me.DataGridViewTextBoxColumn31.HeaderText = "Estrazione_P2"
+        Me.DataGridViewTextBoxColumn31.DataPropertyName = "Estrazione_T2"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "Estrazione_T2"
         Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
         Me.DataGridViewTextBoxColumn31.Visible = False
         '
