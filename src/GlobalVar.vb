@@ -9,7 +9,7 @@ Public Module GlobalVar
     Public rxbuffer As String
     Public Write_to_PLC As Boolean
 
-    Public Cartella As String = My.Application.Info.DirectoryPath
+    Public Cartella As String = Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
     Public CartellaDatabase As String = Cartella & "\Database\"
     Public onLine As Boolean = Api_ini.IniRead(Cartella + "\Setting.ini", "PLC", "OnLine", "0", False) = "1"
 

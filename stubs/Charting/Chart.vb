@@ -89,6 +89,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public Sub New()
             Series = New SeriesCollection(Me)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             DoubleBuffered = True
             BackColor = Color.White
         End Sub

@@ -1,0 +1,45 @@
+' Avvio del programma sotto Mono; su Windows non serve. Mono lancia NotImplementedException quando si
+' impostano SerialPort.ReceivedBytesThreshold e DiscardNull (frmHome_Load lo fa sempre) e non solleva mai
+' SerialPort.DataReceived. Questo avvio salta quelle impostazioni con una patch Harmony e, mentre il
+' programma gira, solleva DataReceived sulle porte seriali aperte delle sue finestre quando ci sono byte
+' in attesa, come fa Windows. Uso: mono Avvio.exe percorso/Pressurizzazione.exe
+Public Module Avvio
+    <STAThread>
+    Public Sub Main(ByVal args As String())
+        Applica()
+        Dim Programma = Assembly.LoadFrom(args(0))
+        Programma.EntryPoint.Invoke(Nothing, {args.Skip(1).ToArray()})
+    End Sub
+
+    Public Sub Applica()
+        Dim Patch As New Harmony("Pressurizzazione.Avvio")
+        For Each Proprieta In {"ReceivedBytesThreshold", "DiscardNull"}
+            Patch.Patch(GetType(SerialPort).GetProperty(Proprieta).SetMethod,
+                        prefix:=New HarmonyMethod(GetType(Avvio).GetMethod("SaltaImpostazione", BindingFlags.NonPublic Or BindingFlags.Static)))
+        Next
+        Dim Sorveglianza As New Thread(AddressOf SollevaDataReceived) With {.IsBackground = True}
+        Sorveglianza.Start()
+    End Sub
+
+    Private Function SaltaImpostazione() As Boolean
+        Return False
+    End Function
+
+    Private Sub SollevaDataReceived()
+        Dim OnDataReceived = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(SerialDataReceivedEventArgs)}, Nothing)
+        Dim Argomenti = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {SerialData.Chars}, Nothing)
+        Do
+            Thread.Sleep(10)
+            Try
+                For Each Finestra As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    For Each Campo In Finestra.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(SerialPort))
+                        Dim Porta As SerialPort = Campo.GetValue(Finestra)
+                        If Porta IsNot Nothing AndAlso Porta.IsOpen AndAlso Porta.BytesToRead > 0 Then OnDataReceived.Invoke(Porta, {Argomenti})
+                    Next
+                Next
+            Catch ex As InvalidOperationException
+                ' L'elenco delle finestre è cambiato durante la lettura: si riprova al giro dopo.
+            End Try
+        Loop
+    End Sub
+End Module
