@@ -251,7 +251,7 @@ Public Class cuHome
     Private Sub dgvRicette_SelectionChanged(sender As Object, e As EventArgs) Handles dgvRicette.SelectionChanged
         ' The index refers to a row in dgvRicette but is used to read TubiDataGridView. This only
         ' works because DatiTabella copies the rows one to one in the same order.
-        selectedP1 = dgvRicette.SelectedRows.Item(0).Index
+        If dgvRicette.SelectedRows.Count > 0 Then selectedP1 = dgvRicette.SelectedRows.Item(0).Index
     End Sub
 
     Private Sub cuHome_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
