@@ -23,6 +23,7 @@ Public Class cuRicette
 
     Private Sub btnAggiungi_Click(sender As Object, e As EventArgs) Handles btnAggiungi.Click
         TubiBindingSource.AddNew()
+        TubiBindingSource.MoveLast()
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click

@@ -1062,6 +1062,7 @@ Public Class frmHome
     End Sub
     Sub aggDati()
         CuHome1.DatiTabella()
+        CuHome2.DatiTabella()
     End Sub
     Private Sub tsbTrend_Click(sender As Object, e As EventArgs) Handles tsbTrend.Click
         GlobalVar.Visualizza_Scheda("Grafico", 3)
