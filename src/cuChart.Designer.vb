@@ -26,7 +26,6 @@ Partial Class cuChart
         Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Me.lblLabel = New System.Windows.Forms.Label()
         Me.lstRegistrazioni = New System.Windows.Forms.ListBox()
-        Me.lblIntestazione = New System.Windows.Forms.Label()
         Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
         CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -48,20 +47,13 @@ Partial Class cuChart
         Me.lstRegistrazioni.Size = New System.Drawing.Size(250, 590)
         Me.lstRegistrazioni.TabIndex = 1
         '
-        'lblIntestazione
-        '
-        Me.lblIntestazione.Location = New System.Drawing.Point(280, 60)
-        Me.lblIntestazione.Name = "lblIntestazione"
-        Me.lblIntestazione.Size = New System.Drawing.Size(690, 80)
-        Me.lblIntestazione.TabIndex = 2
-        '
         'Chart1
         '
         Me.Chart1.BorderlineColor = System.Drawing.Color.Black
         Me.Chart1.BorderlineDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Solid
         ChartArea1.Name = "ChartArea1"
         Me.Chart1.ChartAreas.Add(ChartArea1)
-        Me.Chart1.Location = New System.Drawing.Point(280, 150)
+        Me.Chart1.Location = New System.Drawing.Point(280, 60)
         Me.Chart1.Name = "Chart1"
         Series1.ChartArea = "ChartArea1"
         Series1.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.FastLine
@@ -70,7 +62,7 @@ Partial Class cuChart
         Series1.Name = "Series1"
         Me.Chart1.Series.Add(Series1)
         Me.Chart1.Size = New System.Drawing.Size(690, 500)
-        Me.Chart1.TabIndex = 3
+        Me.Chart1.TabIndex = 2
         '
         'cuChart
         '
@@ -78,7 +70,6 @@ Partial Class cuChart
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Controls.Add(Me.Chart1)
-        Me.Controls.Add(Me.lblIntestazione)
         Me.Controls.Add(Me.lstRegistrazioni)
         Me.Controls.Add(Me.lblLabel)
         Me.Name = "cuChart"
@@ -91,6 +82,5 @@ Partial Class cuChart
 
     Friend WithEvents lblLabel As System.Windows.Forms.Label
     Friend WithEvents lstRegistrazioni As System.Windows.Forms.ListBox
-    Friend WithEvents lblIntestazione As System.Windows.Forms.Label
     Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
 End Class

@@ -20,7 +20,6 @@ Public Class cuChart
         Chart1.Series(0).Points.Clear()
         If lstRegistrazioni.SelectedItem Is Nothing Then Return
         Dim Righe = File.ReadAllLines(CartellaDatabase & lstRegistrazioni.SelectedItem)
-        lblIntestazione.Text = String.Join(vbCrLf, Righe.TakeWhile(Function(r) r <> ";Pressione;Tempo"))
         For Each Riga In Righe.SkipWhile(Function(r) r <> ";Pressione;Tempo").Skip(1)
             Dim Campi = Riga.Split(";"c)
             If Campi.Length >= 3 Then Chart1.Series(0).Points.AddXY(Val(Campi(2)), Val(Campi(1)))
