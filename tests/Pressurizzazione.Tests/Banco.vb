@@ -73,6 +73,11 @@ Public Class Banco
         Oggetto.GetType().GetMethod(Gestore, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Oggetto, {Oggetto, If(Argomenti, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>L'elenco delle ricette di una Home, che il progettista ha dichiarato Protected.</summary>
+    Public Shared Function Elenco(ByVal Pannello As UserControl) As DataGridView
+        Return Pannello.GetType().GetProperty("dgvRicette", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Pannello)
+    End Function
+
     Public Shared Function Attendi(ByVal Condizione As Func(Of Boolean), Optional ByVal Secondi As Integer = 10) As Boolean
         Dim Limite = DateTime.Now.AddSeconds(Secondi)
         While Not Condizione()
