@@ -32,8 +32,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Me.Serie = serie
         End Sub
 
-        Public Sub AddXY(ByVal x As Object, ByVal y As Object)
-            Add(New PointF(CSng(Val(x)), CSng(Val(y))))
+        Public Sub AddXY(ByVal x As Object, ByVal ParamArray y As Object())
+            Add(New PointF(CSng(Val(x)), CSng(Val(y(0)))))
             If Serie.Grafico IsNot Nothing Then Serie.Grafico.Invalidate()
         End Sub
     End Class
