@@ -15,6 +15,9 @@ Public Class Banco
         Dim Ini = Path.Combine(GlobalVar.Cartella, "Setting.ini")
         File.WriteAllLines(Ini, File.ReadAllLines(Ini).Select(Function(r) If(r.StartsWith("PortName="), "PortName=" & Porta, r)))
         File.WriteAllText(FileStato, "")
+        For Each Registrazione In Directory.GetFiles(GlobalVar.CartellaDatabase, "*.csv")
+            File.Delete(Registrazione)
+        Next
         Dim Avvio As New ProcessStartInfo("socat", $"pty,link={Porta},raw,echo=0 EXEC:""mono {Path.Combine(GlobalVar.Cartella, "PlcSimulato.exe")} {FileStato}""") With {
             .UseShellExecute = False, .RedirectStandardError = True}
         Plc = Process.Start(Avvio)
