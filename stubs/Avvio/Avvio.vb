@@ -2,7 +2,7 @@
 ' impostano SerialPort.ReceivedBytesThreshold e DiscardNull (frmHome_Load lo fa sempre) e non solleva mai
 ' SerialPort.DataReceived. Questo avvio salta quelle impostazioni con una patch Harmony e, mentre il
 ' programma gira, solleva DataReceived sulle porte seriali aperte delle sue finestre quando ci sono byte
-' in attesa, come fa Windows. Uso: mono Avvio.exe percorso/Pressurizzazione.exe
+' in attesa, come fa Windows, ma sul filo della finestra. Uso: mono Avvio.exe percorso/Pressurizzazione.exe
 Public Module Avvio
     <STAThread>
     Public Sub Main(ByVal args As String())
@@ -34,11 +34,15 @@ Public Module Avvio
                 For Each Finestra As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     For Each Campo In Finestra.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Where(Function(c) c.FieldType Is GetType(SerialPort))
                         Dim Porta As SerialPort = Campo.GetValue(Finestra)
-                        If Porta IsNot Nothing AndAlso Porta.IsOpen AndAlso Porta.BytesToRead > 0 Then OnDataReceived.Invoke(Porta, {Argomenti})
+                        ' Sul filo della finestra: sotto Mono i controlli aggiornati da un altro filo (libgdiplus)
+                        ' fanno cadere il processo.
+                        If Porta IsNot Nothing AndAlso Porta.IsOpen AndAlso Porta.BytesToRead > 0 Then
+                            Finestra.Invoke(Sub() If Porta.IsOpen AndAlso Porta.BytesToRead > 0 Then OnDataReceived.Invoke(Porta, {Argomenti}))
+                        End If
                     Next
                 Next
             Catch ex As InvalidOperationException
-                ' L'elenco delle finestre è cambiato durante la lettura: si riprova al giro dopo.
+                ' L'elenco delle finestre è cambiato o la finestra si è chiusa: si riprova al giro dopo.
             End Try
         Loop
     End Sub
