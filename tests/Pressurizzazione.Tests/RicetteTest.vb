@@ -47,6 +47,8 @@ Public Class RicetteTest
         Assert.Equal(150.0, Salvata("Estrazione_P2"))
         Assert.Equal(25.0, Salvata("Estrazione_T2"))
         Assert.Equal(25.0, B.Home.CuRicette1.TubiDataGridView.Item(33, Indice("Tubo salvato")).Value)
+        B.Esegui(Sub() B.Home.CuRicette1.TubiBindingSource.Position = Indice("Tubo salvato"))
+        Assert.Equal({New PointF(0, 0), New PointF(0, 0), New PointF(25, 150)}, B.Home.CuRicette1.ChartEstraz.Series(0).Points.Take(3))
         B.Esegui(Sub() GlobalVar.Visualizza_Scheda("Home", 3))
     End Sub
 
