@@ -13,6 +13,7 @@ dotnet build src/Pressurizzazione.vbproj -v q -nologo
 dotnet build stubs/Avvio/Avvio.vbproj -v q -nologo
 COMANDO="mono $RADICE/stubs/Avvio/bin/Debug/net48/Avvio.exe $PROGRAMMA/Pressurizzazione.exe"
 export MONO_IOMAP=all
+sed -i 's/^OnLine=1/OnLine=0/' "$PROGRAMMA/Setting.ini"
 
 if [ "$1" = online ]; then
     dotnet build stubs/PlcSimulato/PlcSimulato.vbproj -v q -nologo
@@ -24,7 +25,7 @@ if [ "$1" = online ]; then
     socat pty,link="$PORTA",raw,echo=0 EXEC:"mono $RADICE/stubs/PlcSimulato/bin/Debug/net48/PlcSimulato.exe $PLC_STATO" 2>"$PLC_LOG" &
     PLC=$!
     sed -i 's/^OnLine=0/OnLine=1/' "$PROGRAMMA/Setting.ini"
-    trap 'kill $PLC 2>/dev/null; sed -i "s/^OnLine=1/OnLine=0/" "$PROGRAMMA/Setting.ini"' EXIT
+    trap 'kill $PLC 2>/dev/null' EXIT
     sleep 1
     COMANDO="env LD_PRELOAD=$RADICE/stubs/shim/porta_pty.so $COMANDO"
 fi
