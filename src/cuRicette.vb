@@ -31,7 +31,7 @@ Public Class cuRicette
     End Sub
 
     ''' <summary>
-    ''' I due grafici mostrano i passi della ricette corrente: pressione sul tempo cumulato dei passi.
+    ''' I due grafici mostrano i passi della ricetta corrente: pressione sul tempo cumulato dei passi.
     ''' </summary>
     Private Sub TubiBindingSource_CurrentItemChanged(sender As Object, e As EventArgs) Handles TubiBindingSource.CurrentItemChanged
         ChartCollaudo.Series(0).Points.Clear()

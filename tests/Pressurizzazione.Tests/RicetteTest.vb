@@ -49,7 +49,14 @@ Public Class RicetteTest
         Assert.Equal(25.0, B.Home.CuRicette1.TubiDataGridView.Item(33, Indice("Tubo salvato")).Value)
         B.Esegui(Sub() B.Home.CuRicette1.TubiBindingSource.Position = Indice("Tubo salvato"))
         Assert.Equal({New PointF(0, 0), New PointF(0, 0), New PointF(25, 150)}, B.Home.CuRicette1.ChartEstraz.Series(0).Points.Take(3))
-        B.Esegui(Sub() GlobalVar.Visualizza_Scheda("Home", 3))
+
+        B.Esegui(Sub()
+                     B.Home.CuRicette1.btnDelete.PerformClick()
+                     B.Home.CuRicette1.btnSalva.PerformClick()
+                     GlobalVar.Visualizza_Scheda("Home", 3)
+                 End Sub)
+        Call New Ricette_TubiDataSetTableAdapters.TubiTableAdapter().Fill(Tabella)
+        Assert.DoesNotContain("Tubo salvato", Tabella.Rows.Cast(Of DataRow)().Select(Function(r) r("Descrizione").ToString()))
     End Sub
 
     <Fact>
