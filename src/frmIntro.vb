@@ -9,7 +9,12 @@ Public Class frmIntro
             GlobalVar.cidOperatore = txtOperatore.Text
             txtOperatore.Text = ""
             frmHome.Show()
+            Me.Owner = frmHome
             Me.Hide()
         End If
+    End Sub
+
+    Private Sub frmIntro_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        txtOperatore.Focus()
     End Sub
 End Class

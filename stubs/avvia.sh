@@ -13,6 +13,7 @@ dotnet build src/Pressurizzazione.vbproj -v q -nologo
 dotnet build stubs/Avvio/Avvio.vbproj -v q -nologo
 COMANDO="mono $RADICE/stubs/Avvio/bin/Debug/net48/Avvio.exe $PROGRAMMA/Pressurizzazione.exe"
 export MONO_IOMAP=all
+export FONTCONFIG_FILE=$RADICE/stubs/caratteri/fonts.conf
 sed -i 's/^OnLine=1/OnLine=0/' "$PROGRAMMA/Setting.ini"
 
 if [ "$1" = online ]; then
@@ -33,5 +34,9 @@ fi
 if [ -n "$DISPLAY" ]; then
     $COMANDO
 else
-    xvfb-run -a -s "-screen 0 1920x1080x24" bash -c "openbox & $COMANDO"
+    # Mono chiede di massimizzare frmHome, ma openbox non massimizza una finestra senza MaximizeBox: la
+    # regola qui sotto la mette almeno in 0,0 (Mono la metterebbe in 22,22, oltre il bordo destro).
+    sed 's|^</applications>|<application title="Pressurizzazione"><position force="yes"><x>0</x><y>0</y></position></application>&|' \
+        /etc/xdg/openbox/rc.xml > "$PROGRAMMA/openbox.xml"
+    xvfb-run -a -s "-screen 0 1920x1080x24" bash -c "openbox --config-file $PROGRAMMA/openbox.xml & $COMANDO"
 fi

@@ -2,14 +2,21 @@
 ' impostano SerialPort.ReceivedBytesThreshold e DiscardNull (frmHome_Load lo fa sempre) e non solleva mai
 ' SerialPort.DataReceived. Questo avvio salta quelle impostazioni con una patch Harmony e, mentre il
 ' programma gira, solleva DataReceived sulle porte seriali aperte delle sue finestre quando ci sono byte
-' in attesa, come fa Windows, ma sul filo della finestra. Uso: mono Avvio.exe percorso/Pressurizzazione.exe
+' in attesa, come fa Windows, ma sul filo della finestra; all'uscita non finalizza le finestre (vedi
+' TerminaSubito). Uso: mono Avvio.exe percorso/Pressurizzazione.exe
 Public Module Avvio
     <STAThread>
     Public Sub Main(ByVal args As String())
         Applica()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() TerminaSubito(Environment.ExitCode)
         Dim Programma = Assembly.LoadFrom(args(0))
         Programma.EntryPoint.Invoke(Nothing, {args.Skip(1).ToArray()})
     End Sub
+
+    ' End (tsbExit, F10) chiude il processo con le finestre ancora aperte, e Mono all'uscita finalizza anche
+    ' i loro controlli, che ridispongono i figli con caratteri e socket già chiusi (GDI+ InvalidParameter,
+    ' ObjectDisposedException). Come su Windows, si esce senza finalizzare ciò che è ancora in uso.
+    Private Declare Sub TerminaSubito Lib "libc" Alias "_exit" (Codice As Integer)
 
     Public Sub Applica()
         Dim Patch As New Harmony("Pressurizzazione.Avvio")
