@@ -65,7 +65,7 @@ Public Class cuHome
     ''' </summary>
     Sub Dati_Estrazione()
         Dim Passo, Ctrl As Integer
-        Dim ValoreDaConvertire As String
+        Dim ValoreDaConvertire As Double
 
         If frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value IsNot DBNull.Value Then
             frmHome.CuEstrazione1.txtTipo.Text = frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value
@@ -147,7 +147,7 @@ Public Class cuHome
         Next
 
         Passo = 1
-        ' The temperature is stored times ten as text. For example, 25.5 becomes 255. An empty
+        ' The temperature is stored times ten as text. For example, 25.5 becomes "0255". An empty
         ' cell becomes "0000".
         For Ctrl = 31 To 39 Step 2
 
@@ -165,7 +165,7 @@ Public Class cuHome
     ''' </summary>
     Sub Dati_Collaudo()
         Dim Passo, Ctrl As Integer
-        Dim ValoreDaConvertire As String
+        Dim ValoreDaConvertire As Double
         If frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value IsNot DBNull.Value Then
             frmHome.CuCollaudo1.txtTipo.Text = frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value
         Else : frmHome.CuCollaudo1.txtTipo.Text = ""
@@ -177,13 +177,13 @@ Public Class cuHome
             frmHome.CuCollaudo1.txtDiametro.Text = ""
         End If
 
-        If frmHome.CuRicette1.TubiDataGridView.Item(3, selectedP1).Value IsNot DBNull.Value Then
+        If frmHome.CuRicette1.TubiDataGridView.Item(8, selectedP1).Value IsNot DBNull.Value Then
             frmHome.CuCollaudo1.txtPressione.Text = frmHome.CuRicette1.TubiDataGridView.Item(8, selectedP1).Value
         Else
             frmHome.CuCollaudo1.txtPressione.Text = ""
         End If
 
-        If frmHome.CuRicette1.TubiDataGridView.Item(4, selectedP1).Value IsNot DBNull.Value Then
+        If frmHome.CuRicette1.TubiDataGridView.Item(9, selectedP1).Value IsNot DBNull.Value Then
             frmHome.CuCollaudo1.txtTemp.Text = frmHome.CuRicette1.TubiDataGridView.Item(9, selectedP1).Value
         Else
             frmHome.CuCollaudo1.txtTemp.Text = ""

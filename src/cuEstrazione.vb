@@ -172,7 +172,6 @@ Public Class cuEstrazione
     Private Sub StartMemorizza()
         Try
 
-            Dim sw As StreamWriter
             contatore = 0
             ' Positions 1-2, 4-5, 9-10, 12-13 and 15-16 are taken from the date text. This assumes
             ' the current culture prints dates as dd/MM/yyyy HH:mm:ss, giving day, month,
@@ -186,16 +185,16 @@ Public Class cuEstrazione
 
             tmrProva.Enabled = True
             'apre il file in scrittura
-            sw = New StreamWriter(nomeFile, True)
-            sw.WriteLine(frmHome.lblOperatore.Text & ";" & cartellinoP1 & ";" & DateTime.Now)
-            sw.WriteLine("Estrazione Pompa 1")
+            Using sw As New StreamWriter(nomeFile, True)
+                sw.WriteLine(frmHome.lblOperatore.Text & ";" & cartellinoP1 & ";" & DateTime.Now)
+                sw.WriteLine("Estrazione Pompa 1")
 
-            sw.WriteLine("Inizio Pezzatura : " & txtInizioPezzatura.Text)
-            sw.WriteLine("Fine Pezzatura : " & txtFinePezzatura.Text)
-            sw.WriteLine(lblLunghezza.Text)
+                sw.WriteLine("Inizio Pezzatura : " & txtInizioPezzatura.Text)
+                sw.WriteLine("Fine Pezzatura : " & txtFinePezzatura.Text)
+                sw.WriteLine(lblLunghezza.Text)
 
-            sw.WriteLine(";Pressione;Tempo")
-            sw.Close()
+                sw.WriteLine(";Pressione;Tempo")
+            End Using
             timeEstrazione = 0
             tentativi = 0
 
@@ -208,12 +207,11 @@ Public Class cuEstrazione
         Try
             ' An empty file name means no run has started, so nothing is written or plotted.
             If nomeFile <> "" Then
-                Dim sw As StreamWriter
-                sw = New StreamWriter(nomeFile, True)
-                ' Each row has an empty first column, the pressure as displayed, and the
-                ' controller time divided by 10.
-                sw.WriteLine(";" & lblPressione.Text & ";" & GlobalVar.timeCollaudoP1)
-                sw.Close()
+                Using sw As New StreamWriter(nomeFile, True)
+                    ' Each row has an empty first column, the pressure as displayed, and the
+                    ' controller time divided by 10.
+                    sw.WriteLine(";" & lblPressione.Text & ";" & GlobalVar.timeCollaudoP1)
+                End Using
                 Chart1.Series(0).Points.AddXY(Val(GlobalVar.timeCollaudoP1), Val(lblPressione.Text))
                 Me.Refresh()
 

@@ -191,20 +191,19 @@ Public Class cuEstrazione2
             ' The timer interval is 1000 ms, giving one record per second.
             tmrProva.Enabled = True
 
-            Dim sw2 As IO.StreamWriter
             'Condiderando che le pulizie, carico pezzi, ecc... non sono registrabili in quanto non possiedono
             'lunghezza in metri e tempo non fissi, e quindi x e y sono variabili a seconda della quantità di 
             'metri che viene portata in pressione, ad ogni apertura del file ci scrivo anche un . per differenziare
             'un ciclo della stessa tipologia.
 
-            sw2 = New StreamWriter(nomeFile, True)
-            sw2.WriteLine(frmHome.lblOperatore.Text & ";" & cartellinoP2 & ";" & Date.Now)
-            sw2.WriteLine("Estrazione Pompa 2")
-            sw2.WriteLine("Inizio Pezzatura : " & txtInizioPezzatura.Text)
-            sw2.WriteLine("Fine Pezzatura : " & txtFinePezzatura.Text)
-            sw2.WriteLine(lblLunghezza.Text)
-            sw2.WriteLine(";Pressione;Tempo")
-            sw2.Close()
+            Using sw2 As New StreamWriter(nomeFile, True)
+                sw2.WriteLine(frmHome.lblOperatore.Text & ";" & cartellinoP2 & ";" & Date.Now)
+                sw2.WriteLine("Estrazione Pompa 2")
+                sw2.WriteLine("Inizio Pezzatura : " & txtInizioPezzatura.Text)
+                sw2.WriteLine("Fine Pezzatura : " & txtFinePezzatura.Text)
+                sw2.WriteLine(lblLunghezza.Text)
+                sw2.WriteLine(";Pressione;Tempo")
+            End Using
             timeEstrazione = 0
             tentativi = 0
         Catch exp As IO.IOException
@@ -217,11 +216,10 @@ Public Class cuEstrazione2
             ' Before the first start nomeFile is empty, so nothing is written or plotted.
             If nomeFile <> "" Then
 
-                Dim sw As IO.StreamWriter
-                sw = New StreamWriter(nomeFile, True)
-                ' The leading ";" keeps each row aligned under the ";Pressione;Tempo" header.
-                sw.WriteLine(";" & lblPressione.Text & ";" & timeCollaudoP2)
-                sw.Close()
+                Using sw As New StreamWriter(nomeFile, True)
+                    ' The leading ";" keeps each row aligned under the ";Pressione;Tempo" header.
+                    sw.WriteLine(";" & lblPressione.Text & ";" & timeCollaudoP2)
+                End Using
 
                 ' X is the controller time already divided by 10 in the refresh tick, and Y is the
                 ' pressure shown on screen.

@@ -65,7 +65,7 @@ Public Class cuHome2
     ''' </summary>
     Sub Dati_Estrazione()
         Dim indice1, indice2 As Integer
-        Dim param1 As String
+        Dim param1 As Double
 
         If frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value IsNot DBNull.Value Then 'Tipo
             frmHome.cuEstrazione2.txtTipo.Text = frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value
@@ -141,7 +141,6 @@ Public Class cuHome2
             If frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value IsNot DBNull.Value Then
                 param1 = frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value
 
-                ' The value reaches String.Format already as a String.
                 pEstrazioneP2(indice2) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {param1})
             Else
                 ' A missing step is sent as "0000".
@@ -173,7 +172,7 @@ Public Class cuHome2
     ''' </summary>
     Sub Dati_Collaudo()
         Dim indice1, indice2 As Integer
-        Dim param1 As String
+        Dim param1 As Double
 
         If frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value IsNot DBNull.Value Then
             frmHome.cuCollaudo2.txtTipo.Text = frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value
@@ -185,13 +184,12 @@ Public Class cuHome2
         Else
             frmHome.cuCollaudo2.txtDiametro.Text = ""
         End If
-        If frmHome.cuRicette1.TubiDataGridView.Item(3, selectedP2).Value IsNot DBNull.Value Then
-            ' The test checks column 3, but the value shown is read from column 8.
+        If frmHome.cuRicette1.TubiDataGridView.Item(8, selectedP2).Value IsNot DBNull.Value Then
             frmHome.cuCollaudo2.txtPressione.Text = frmHome.cuRicette1.TubiDataGridView.Item(8, selectedP2).Value 'pressione prova idraulica
         Else
             frmHome.cuCollaudo2.txtPressione.Text = ""
         End If
-        If frmHome.cuRicette1.TubiDataGridView.Item(4, selectedP2).Value IsNot DBNull.Value Then
+        If frmHome.cuRicette1.TubiDataGridView.Item(9, selectedP2).Value IsNot DBNull.Value Then
             frmHome.cuCollaudo2.txtTemp.Text = frmHome.cuRicette1.TubiDataGridView.Item(9, selectedP2).Value
         Else
             frmHome.cuCollaudo2.txtTemp.Text = ""

@@ -76,6 +76,7 @@ Public Class frmHome
     Private Sub count_1()
 
         Dim CheckSum As String
+        Dim Comando As String
 
         ' Only Load assigns a, and it sets it to 0, so this poll runs for the life of the process.
         ' t1 is a foreground thread, which is why exit goes through End.
@@ -83,15 +84,15 @@ Public Class frmHome
 
             ' Host Link read: unit 00, command RD, start word 0499, 50 words. The reply is parsed
             ' in comPLC_DataReceived.
-            GlobalVar.CommandString = ("@00RD04990050")
-            HostLink.CalcoloFCSData(GlobalVar.CommandString, CheckSum)
+            Comando = ("@00RD04990050")
+            HostLink.CalcoloFCSData(Comando, CheckSum)
 
             ' The frame is command + FCS + "*" + CR LF. WriteLine then appends the port's NewLine
             ' as well.
-            GlobalVar.CommandString = GlobalVar.CommandString + CheckSum + "*" & vbCrLf
+            Comando = Comando + CheckSum + "*" & vbCrLf
 
             If GlobalVar.onLine = True Then
-                comPLC.WriteLine(GlobalVar.CommandString)
+                comPLC.WriteLine(Comando)
             End If
 
 
@@ -111,8 +112,8 @@ Public Class frmHome
         Dim Num As String
         Dim BitToSet As String
 
-        ' Suspend stops the poll so its read frames do not interleave with these writes. It also
-        ' stops count_1 from overwriting GlobalVar.CommandString, which both threads assign.
+        ' Suspend stops the poll so its read frames do not interleave with these writes. count_1
+        ' builds its frame in its own variable, so it never touches GlobalVar.CommandString.
         t1.Suspend()
         ' With Write_to_PLC True, the receive handler skips parsing while the replies to these
         ' writes come in.
@@ -399,6 +400,7 @@ Public Class frmHome
         If GlobalVar.onLine Then comPLC.WriteLine(GlobalVar.CommandString)
         System.Threading.Thread.Sleep(250)
 
+        GlobalVar.timeCollaudoTotaleP1 = 0
         For Indice = 1 To 5
             pValue1 = GlobalVar.pEstrazioneP1(Indice)
             tValue = GlobalVar.tEstrazioneP1(Indice)
@@ -468,6 +470,7 @@ Public Class frmHome
         If GlobalVar.onLine Then comPLC.WriteLine(GlobalVar.CommandString)
         System.Threading.Thread.Sleep(250)
 
+        GlobalVar.timeCollaudoTotaleP2 = 0
         For Indice = 1 To 5
             pValue1 = GlobalVar.pEstrazioneP2(Indice)
             tValue = GlobalVar.tEstrazioneP2(Indice)
@@ -542,12 +545,11 @@ Public Class frmHome
 
         tollerMin1 = Format(pValue1, "0000")
 
-        ' Unlike the minimum, these assign text straight to a Double. Non-numeric text therefore
-        ' raises an exception instead of becoming 0.
-        pValue1 = Me.CuCollaudo1.txtDif_Massima.Text
+        ' Like the minimum, these go through Val, so empty or non-numeric text becomes 0.
+        pValue1 = Val(Me.CuCollaudo1.txtDif_Massima.Text)
         tollerMax1 = Format(pValue1, "0000")
 
-        pValue1 = Me.CuCollaudo1.txtTempCollaudo.Text
+        pValue1 = Val(Me.CuCollaudo1.txtTempCollaudo.Text)
         tStab = Format(pValue1, "0000")
 
 
@@ -656,10 +658,10 @@ Public Class frmHome
 
         tollerMin1 = Format(pValue1, "0000")
 
-        pValue1 = Me.CuCollaudo2.txtDif_Massima.Text
+        pValue1 = Val(Me.CuCollaudo2.txtDif_Massima.Text)
         tollerMax1 = Format(pValue1, "0000")
 
-        pValue1 = Me.CuCollaudo2.txtTempCollaudo.Text
+        pValue1 = Val(Me.CuCollaudo2.txtTempCollaudo.Text)
         tStab = Format(pValue1, "0000")
         GlobalVar.CommandString = "@00WD110000020000" + tollerMin1 + "0000" + tollerMax1 + "000000010000" + tStab
 
@@ -960,7 +962,7 @@ Public Class frmHome
                             ' is read from position 128 onward. The first word sits at positions
                             ' 5-8 and Array_DM(0) starts at 9.
                             FF = FF + 3
-                            For II = 29 To 50
+                            For II = 29 To 48
 
                                 GlobalVar.Array_DM(II) = Val(Mid(GlobalVar.rxbuffer, FF, 4))
 
@@ -983,7 +985,7 @@ Public Class frmHome
 
     ''' <summary>
     ''' KeyPreview is True, so these keys reach the form even while a child control has focus. F5
-    ''' and F6 drive position 1 only.
+    ''' and F6 drive position 1 only, and only on line: off line t1 is never started.
     ''' </summary>
     Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
@@ -997,12 +999,12 @@ Public Class frmHome
 
 
             Case Keys.F5
-                If GlobalVar.SchedaSelezionata = "Home" Then
+                If GlobalVar.SchedaSelezionata = "Home" And GlobalVar.onLine Then
 
                     Estrazione()
                 End If
             Case Keys.F6
-                If GlobalVar.SchedaSelezionata = "Home" Then Collaudo()
+                If GlobalVar.SchedaSelezionata = "Home" And GlobalVar.onLine Then Collaudo()
             Case Keys.F7
 
             Case Keys.F8
@@ -1125,9 +1127,8 @@ Public Class frmHome
         Dim BitToSet As String
 
         If Not GlobalVar.abilModificaPressioneP1 Then
-            ' A result below zero formats with a minus sign: 5 - 10 gives "-0005", which is five
-            ' characters.
-            pValue1 = pValue - 10
+            ' Not below zero, which would format with a minus sign ("-0005", five characters).
+            pValue1 = Math.Max(pValue - 10, 0)
         Else
             pValue1 = pValue
         End If
@@ -1248,7 +1249,7 @@ Public Class frmHome
         Dim Num As String
         Dim BitToSet As String
         If Not GlobalVar.abilModificaPressioneP2 Then
-            pValue1 = pValue - 5
+            pValue1 = Math.Max(pValue - 10, 0)
         Else
             pValue1 = pValue
         End If

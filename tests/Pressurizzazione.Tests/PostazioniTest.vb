@@ -97,7 +97,7 @@ Public Class PostazioniTest
 
     <Fact>
     Public Sub CollaudoP1ConfermaIlCartellinoEInviaTolleranzeEPassi()
-        B.Ricetta("Descrizione", "Coll P1", "P_Estrazione", 5, "Temp", 30, "Collaudo_P1", 200, "Collaudo_T1", 6, "Collaudo_P10", 50, "Tolleranza_P", 5, "Tolleranza_N", -3)
+        B.Ricetta("Descrizione", "Coll P1", "Collaudo_P1", 200, "Collaudo_T1", 6, "Collaudo_P10", 50, "Tolleranza_P", 5, "Tolleranza_N", -3)
         Scegli(B.Home.CuHome1, "Coll P1", "CO1234")
         B.Esegui(Sub() B.Home.CuHome1.btnCollaudo.PerformClick())
         Dim C = B.Home.CuCollaudo1
@@ -137,14 +137,23 @@ Public Class PostazioniTest
 
     <Fact>
     Public Sub CollaudoP2ApreIlSuoPannelloEUnCartellinoCortoNonSiConferma()
-        B.Ricetta("Descrizione", "Coll P2", "Collaudo_P1", 180, "Collaudo_T1", 4)
+        B.Ricetta("Descrizione", "Coll P2", "P_Estrazione", 5, "Temp", 30)
         Scegli(B.Home.CuHome2, "Coll P2", "CO5678")
         Dim Prima = B.Scritture().Count
         B.Esegui(Sub() B.Home.CuHome2.btnCollaudo.PerformClick())
-        Assert.True(B.Home.CuCollaudo2.Visible)
-        Assert.Equal("Coll P2", B.Home.CuCollaudo2.txtTipo.Text)
+        Dim C = B.Home.CuCollaudo2
+        Assert.True(C.Visible)
+        Assert.Equal({"Coll P2", "", ""}, {C.txtTipo.Text, C.txtPressione.Text, C.txtTemp.Text})
         Assert.Equal("CO5678", GlobalVar.cartellinoP2)
         Assert.Equal("@00WD0552000253*", Nuove(Prima)(0))
+
+        ' Senza tolleranza massima né tempo di collaudo si inviano zeri e il PLC torna a essere letto.
+        Prima = B.Scritture().Count
+        B.Esegui(Sub() C.btnStart.PerformClick())
+        Dim Tolleranze = "@00WD1100" & "00020000" & "0000" & "0000" & "0000" & "000000010000" & "0000"
+        Assert.Equal(Tolleranze, Nuove(Prima)(2).Substring(0, Tolleranze.Length))
+        Assert.False(GlobalVar.Write_to_PLC)
+        B.Esegui(Sub() C.btnStop.PerformClick())
 
         B.Esegui(Sub()
                      GlobalVar.CartellinoConfermatoP2 = False
@@ -170,6 +179,18 @@ Public Class PostazioniTest
             GlobalVar.onLine = True
         End Try
         Assert.False(B.Home.CuEstrazione1.Visible)
+        Assert.Empty(Nuove(Prima))
+        GlobalVar.onLine = False
+        Try
+            B.Esegui(Sub()
+                         GlobalVar.Visualizza_Scheda("Home", 3)
+                         Banco.Evento(B.Home, "Form1_KeyDown", New KeyEventArgs(Keys.F5))
+                         Banco.Evento(B.Home, "Form1_KeyDown", New KeyEventArgs(Keys.F6))
+                     End Sub)
+        Finally
+            GlobalVar.onLine = True
+        End Try
+        Assert.False(B.Home.CuEstrazione1.Visible Or B.Home.CuCollaudo1.Visible)
         Assert.Empty(Nuove(Prima))
     End Sub
 

@@ -76,7 +76,7 @@ Public Class RicetteTest
     Public Sub LaRicettaSceltaRiempieIPannelliEIPassiConIPredefinitiPerLeCelleVuote()
         B.Ricetta("Descrizione", "Dati P1", "P_Estrazione", 5, "Temp", 30, "%", 10, "P_Min", 120, "P_Max", 3, "Collaudo_P1", 200, "Collaudo_T1", 6,
                   "Tolleranza_P", 5, "Tolleranza_N", -3, "Estrazione_P1", 100, "Estrazione_T1", 2.5, "DeltaPo", 1, "DeltaP1", 2, "DeltAp2", 4)
-        B.Ricetta("Descrizione", "Dati P2", "Temp", 45, "Collaudo_T1", 4, "DeltaPo", 7, "DeltaP1", 8, "DeltAp2", 9, "Coefficente", 0.5)
+        B.Ricetta("Descrizione", "Dati P2", "Temp", 45, "Collaudo_T1", 4, "Collaudo_P2", 90, "Estrazione_P1", 50, "Estrazione_T1", 1.5, "DeltaPo", 7, "DeltaP1", 8, "DeltAp2", 9, "Coefficente", 0.5)
         B.Esegui(Sub()
                      GlobalVar.selectedP1 = Indice("Dati P1")
                      GlobalVar.selectedP2 = Indice("Dati P2")
@@ -89,13 +89,14 @@ Public Class RicetteTest
         Assert.Equal({"Dati P1", "5", "30", "10", "120", "3", "4"}, {E1.txtTipo.Text, E1.txtPressione.Text, E1.TextBox1.Text, E1.txtP_Iniziale.Text, E1.txtDif_Minima.Text, E1.txtDif_Massima.Text, E1.TextBox2.Text})
         Assert.Equal(120.0, GlobalVar.maxPressEstrazP1)
         Assert.Equal(1.0, GlobalVar.CoefficienteP1)
-        Assert.Equal({"100", "25", "0000", "0000"}, {GlobalVar.pEstrazioneP1(1), GlobalVar.tEstrazioneP1(1), GlobalVar.pEstrazioneP1(2), GlobalVar.tEstrazioneP1(5)})
+        Assert.Equal({"0100", "0025", "0000", "0000"}, {GlobalVar.pEstrazioneP1(1), GlobalVar.tEstrazioneP1(1), GlobalVar.pEstrazioneP1(2), GlobalVar.tEstrazioneP1(5)})
         Assert.Equal({"200", "6", "5", "-3", "1", "2"}, {C1.txtPressione.Text, C1.txtTemp.Text, C1.txtDif_Massima.Text, C1.txtDif_Minima.Text, C1.TextBox1.Text, C1.TextBox2.Text})
-        Assert.Equal({"200", "60", "0000"}, {GlobalVar.pCollaudoP1(1), GlobalVar.tCollaudoP1(1), GlobalVar.pCollaudoP1(10)})
+        Assert.Equal({"0200", "0060", "0000"}, {GlobalVar.pCollaudoP1(1), GlobalVar.tCollaudoP1(1), GlobalVar.pCollaudoP1(10)})
 
         ' La postazione 2 prende tutto dalla propria ricetta.
         Assert.Equal({"Dati P2", "", "45", "9"}, {E2.txtTipo.Text, E2.txtPressione.Text, E2.TextBox1.Text, E2.TextBox2.Text})
         Assert.Equal({"7", "8"}, {C2.TextBox1.Text, C2.TextBox2.Text})
+        Assert.Equal({"0050", "0015", "0090", "0040"}, {GlobalVar.pEstrazioneP2(1), GlobalVar.tEstrazioneP2(1), GlobalVar.pCollaudoP2(2), GlobalVar.tCollaudoP2(1)})
         Assert.Equal(0.5, GlobalVar.CoefficienteP2)
     End Sub
 End Class
