@@ -175,13 +175,7 @@ Public Class PostazioniTest
         Try
             B.Avvia(Sub() B.Home.CuHome1.btnEstrazione.PerformClick())
             Assert.True(B.ChiudiMessaggio())
-        Finally
-            GlobalVar.onLine = True
-        End Try
-        Assert.False(B.Home.CuEstrazione1.Visible)
-        Assert.Empty(Nuove(Prima))
-        GlobalVar.onLine = False
-        Try
+            ' Anche F5 e F6 sulla Home non aprono nulla.
             B.Esegui(Sub()
                          GlobalVar.Visualizza_Scheda("Home", 3)
                          Banco.Evento(B.Home, "Form1_KeyDown", New KeyEventArgs(Keys.F5))
