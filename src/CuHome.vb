@@ -64,7 +64,7 @@ Public Class cuHome
     ''' cells become empty text, 0 or "0000".
     ''' </summary>
     Sub Dati_Estrazione()
-        Dim Passo, Ctrl As Integer
+        Dim Passo, Colonna As Integer
         Dim ValoreDaConvertire As Double
 
         If frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value IsNot DBNull.Value Then
@@ -137,9 +137,9 @@ Public Class cuHome
         ' Columns 30, 32, 34, 36, 38 hold the five extraction step pressures. Each pressure's step
         ' temperature sits in the next odd column. Passo runs 1 to 5, so index 0 of pEstrazioneP1
         ' is never written.
-        For Ctrl = 30 To 38 Step 2
-            If frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value IsNot DBNull.Value Then
-                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value
+        For Colonna = 30 To 38 Step 2
+            If frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value
                 pEstrazioneP1(Passo) = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else : pEstrazioneP1(Passo) = "0000"
             End If
@@ -149,10 +149,10 @@ Public Class cuHome
         Passo = 1
         ' The temperature is stored times ten as text. For example, 25.5 becomes "0255". An empty
         ' cell becomes "0000".
-        For Ctrl = 31 To 39 Step 2
+        For Colonna = 31 To 39 Step 2
 
-            If frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value IsNot DBNull.Value Then
-                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value * 10
+            If frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value * 10
                 tEstrazioneP1(Passo) = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else : tEstrazioneP1(Passo) = "0000"
             End If
@@ -164,7 +164,7 @@ Public Class cuHome
     ''' Same as Dati_Estrazione, but fills the test panel and the test step arrays.
     ''' </summary>
     Sub Dati_Collaudo()
-        Dim Passo, Ctrl As Integer
+        Dim Passo, Colonna As Integer
         Dim ValoreDaConvertire As Double
         If frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value IsNot DBNull.Value Then
             frmHome.CuCollaudo1.txtTipo.Text = frmHome.CuRicette1.TubiDataGridView.Item(1, selectedP1).Value
@@ -228,9 +228,9 @@ Public Class cuHome
         Passo = 1
         ' Ten test steps: pressures in the even columns 8 to 26 and temperatures in the odd
         ' columns 9 to 27. Passo runs 1 to 10.
-        For Ctrl = 8 To 26 Step 2
-            If frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value IsNot DBNull.Value Then
-                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value
+        For Colonna = 8 To 26 Step 2
+            If frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value
                 pCollaudoP1(Passo) = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else : pCollaudoP1(Passo) = "0000"
             End If
@@ -238,9 +238,9 @@ Public Class cuHome
         Next
 
         Passo = 1
-        For Ctrl = 9 To 27 Step 2
-            If frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value IsNot DBNull.Value Then
-                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Ctrl, selectedP1).Value * 10
+        For Colonna = 9 To 27 Step 2
+            If frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.CuRicette1.TubiDataGridView.Item(Colonna, selectedP1).Value * 10
                 tCollaudoP1(Passo) = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else : tCollaudoP1(Passo) = "0000"
             End If

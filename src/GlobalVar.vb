@@ -30,7 +30,7 @@ Public Module GlobalVar
     Public CoefficienteP2 As Double = 1
     Public maxPressEstrazP1, maxPressEstrazP2 As Double
     Public abilModificaPressioneP1, abilModificaPressioneP2 As Boolean
-    Public passWrodOKP1 As Boolean
+    Public passWordOKP1 As Boolean
     Public frRegistraP1, frRegistraP2 As Boolean
     Public timeCollaudoP1, timeCollaudoP2 As Integer
     Public timeCollaudoTotaleP1, timeCollaudoTotaleP2 As Double

@@ -281,7 +281,7 @@ Public Class cuEstrazione
     Private Sub btnModif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModif.Click
         If pnlModifica.Visible = False Then
             pnlModifica.Visible = True
-            GlobalVar.passWrodOKP1 = False
+            GlobalVar.passWordOKP1 = False
             txtPassModifiche.BackColor = Color.White
             txtPassModifiche.Text = ""
         Else
@@ -297,10 +297,10 @@ Public Class cuEstrazione
 
         ' The comparison runs on every keystroke. Opening the panel clears the flag and the text.
         If txtPassModifiche.Text = passWord2l Then
-            passWrodOKP1 = True
+            passWordOKP1 = True
             txtPassModifiche.BackColor = Color.GreenYellow
         Else
-            passWrodOKP1 = False
+            passWordOKP1 = False
             txtPassModifiche.BackColor = Color.White
         End If
     End Sub

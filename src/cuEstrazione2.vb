@@ -297,7 +297,7 @@ Public Class cuEstrazione2
     Private Sub btnModif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModif.Click
         If pnlModifica.Visible = False Then
             pnlModifica.Visible = True
-            passWrodOKP1 = False
+            passWordOKP1 = False
             txtPassModifiche.BackColor = Color.White
             txtPassModifiche.Text = ""
         Else
@@ -311,10 +311,10 @@ Public Class cuEstrazione2
     Private Sub txtPassModifiche_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPassModifiche.TextChanged
         ' This is checked on every keystroke, so any further edit after a match clears the flag.
         If txtPassModifiche.Text = passWord2l Then
-            passWrodOKP1 = True
+            passWordOKP1 = True
             txtPassModifiche.BackColor = Color.GreenYellow
         Else
-            passWrodOKP1 = False
+            passWordOKP1 = False
             txtPassModifiche.BackColor = Color.White
         End If
     End Sub

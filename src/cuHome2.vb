@@ -64,8 +64,8 @@ Public Class cuHome2
     ''' tEstrazioneP2; a DBNull cell clears its text box.
     ''' </summary>
     Sub Dati_Estrazione()
-        Dim indice1, indice2 As Integer
-        Dim param1 As Double
+        Dim Colonna, Passo As Integer
+        Dim ValoreDaConvertire As Double
 
         If frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value IsNot DBNull.Value Then 'Tipo
             frmHome.cuEstrazione2.txtTipo.Text = frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value
@@ -134,34 +134,34 @@ Public Class cuHome2
         'carico i parametri
 
         'Pressioni Argomento
-        indice2 = 1
+        Passo = 1
         ' Columns 30, 32, 34, 36 and 38 fill pEstrazioneP2(1) to (5); element 0 is never written
         ' here.
-        For indice1 = 30 To 38 Step 2
-            If frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value IsNot DBNull.Value Then
-                param1 = frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value
+        For Colonna = 30 To 38 Step 2
+            If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value
 
-                pEstrazioneP2(indice2) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {param1})
+                pEstrazioneP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
             Else
                 ' A missing step is sent as "0000".
-                pEstrazioneP2(indice2) = "0000"
+                pEstrazioneP2(Passo) = "0000"
             End If
-            indice2 += 1
+            Passo += 1
         Next
         'Temperature Argomento
-        indice2 = 1
+        Passo = 1
         ' The odd columns 31 to 39 pair with the pressure columns above and fill tEstrazioneP2(1)
         ' to (5).
-        For indice1 = 31 To 39 Step 2
-            If frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value IsNot DBNull.Value Then
+        For Colonna = 31 To 39 Step 2
+            If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
                 ' Temperatures are scaled by ten, so a recipe value of 25.5 becomes 255.
-                param1 = frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value * 10
+                ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value * 10
 
-                tEstrazioneP2(indice2) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {param1})
+                tEstrazioneP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
             Else
-                tEstrazioneP2(indice2) = "0000"
+                tEstrazioneP2(Passo) = "0000"
             End If
-            indice2 += 1
+            Passo += 1
         Next
 
     End Sub
@@ -171,8 +171,8 @@ Public Class cuHome2
     ''' tCollaudoP2, using the column pairs 8 to 27 and the tolerances in 28 and 29.
     ''' </summary>
     Sub Dati_Collaudo()
-        Dim indice1, indice2 As Integer
-        Dim param1 As Double
+        Dim Colonna, Passo As Integer
+        Dim ValoreDaConvertire As Double
 
         If frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value IsNot DBNull.Value Then
             frmHome.cuCollaudo2.txtTipo.Text = frmHome.cuRicette1.TubiDataGridView.Item(1, selectedP2).Value
@@ -230,30 +230,30 @@ Public Class cuHome2
         'carico i parametri
 
         'Pressioni Argomento
-        indice2 = 1
+        Passo = 1
         ' Ten pressure columns, 8 to 26, fill pCollaudoP2(1) to (10).
-        For indice1 = 8 To 26 Step 2
-            If frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value IsNot DBNull.Value Then
-                param1 = frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value
+        For Colonna = 8 To 26 Step 2
+            If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value
 
-                pCollaudoP2(indice2) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {param1})
+                pCollaudoP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
             Else
-                pCollaudoP2(indice2) = "0000"
+                pCollaudoP2(Passo) = "0000"
             End If
-            indice2 += 1
+            Passo += 1
         Next
         'Temperature Argomento
-        indice2 = 1
+        Passo = 1
         ' Ten temperature columns, 9 to 27, fill tCollaudoP2(1) to (10), each scaled by ten.
-        For indice1 = 9 To 27 Step 2
-            If frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value IsNot DBNull.Value Then
-                param1 = frmHome.cuRicette1.TubiDataGridView.Item(indice1, selectedP2).Value * 10
+        For Colonna = 9 To 27 Step 2
+            If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
+                ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value * 10
 
-                tCollaudoP2(indice2) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {param1})
+                tCollaudoP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
             Else
-                tCollaudoP2(indice2) = "0000"
+                tCollaudoP2(Passo) = "0000"
             End If
-            indice2 += 1
+            Passo += 1
         Next
 
     End Sub

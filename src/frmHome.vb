@@ -3,7 +3,7 @@
 ''' positions. The two positions' commands differ only in their DM addresses.
 ''' </summary>
 Public Class frmHome
-    Dim a As Integer
+    Dim FineLettura As Integer
     Public t1 As System.Threading.Thread
     Delegate Sub SetTextCallback(ByVal [text] As String)
     ''' <summary>
@@ -63,7 +63,7 @@ Public Class frmHome
         GlobalVar.tipoTolleranza = Api_ini.IniRead(GlobalVar.Cartella + "\Setting.ini", "Tipo", "Tolleranza", "", False)
 
         RxStato = 0
-        a = 0
+        FineLettura = 0
         ' creo il thread 
         t1 = New System.Threading.Thread(AddressOf Me.count_1)
 
@@ -78,9 +78,9 @@ Public Class frmHome
         Dim CheckSum As String
         Dim Comando As String
 
-        ' Only Load assigns a, and it sets it to 0, so this poll runs for the life of the process.
-        ' t1 is a foreground thread, which is why exit goes through End.
-        Do While a < 1
+        ' Only Load assigns FineLettura, and it sets it to 0, so this poll runs for the life of the
+        ' process. t1 is a foreground thread, which is why exit goes through End.
+        Do While FineLettura < 1
 
             ' Host Link read: unit 00, command RD, start word 0499, 50 words. The reply is parsed
             ' in comPLC_DataReceived.
@@ -987,7 +987,7 @@ Public Class frmHome
     ''' KeyPreview is True, so these keys reach the form even while a child control has focus. F5
     ''' and F6 drive position 1 only, and only on line: off line t1 is never started.
     ''' </summary>
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmHome_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F1
                 If GlobalVar.SchedaSelezionata = "Home" Then tlsRicette_Click(sender, e)
@@ -1042,7 +1042,7 @@ Public Class frmHome
     ''' No Interval is set in the designer, so the Timer uses its 100 ms default. The alarm fires
     ''' after 31 ticks without a received byte, about 3.1 s.
     ''' </summary>
-    Private Sub timeOutPLC_fTick(sender As Object, e As EventArgs) Handles timeOutPLC.Tick
+    Private Sub timeOutPLC_Tick(sender As Object, e As EventArgs) Handles timeOutPLC.Tick
         GlobalVar.nTentativiPLC = GlobalVar.nTentativiPLC + 1
         If GlobalVar.nTentativiPLC > 30 And GlobalVar.onLine Then
             ' The timer is off while the box is open. Ticks keep arriving during a modal box, and

@@ -61,7 +61,7 @@ Public Class PostazioniTest
                      E.btnPiu.PerformClick()
                      E.btnPiuLitri.PerformClick()
                  End Sub)
-        Assert.True(GlobalVar.passWrodOKP1)
+        Assert.True(GlobalVar.passWordOKP1)
         Assert.Equal({"@00WD0554006051*", "@00WD058000015F*"}, Nuove(Prima))
         Thread.Sleep(1500)
         B.Stato("DM0503=100")
@@ -178,8 +178,8 @@ Public Class PostazioniTest
             ' Anche F5 e F6 sulla Home non aprono nulla.
             B.Esegui(Sub()
                          GlobalVar.Visualizza_Scheda("Home", 3)
-                         Banco.Evento(B.Home, "Form1_KeyDown", New KeyEventArgs(Keys.F5))
-                         Banco.Evento(B.Home, "Form1_KeyDown", New KeyEventArgs(Keys.F6))
+                         Banco.Evento(B.Home, "frmHome_KeyDown", New KeyEventArgs(Keys.F5))
+                         Banco.Evento(B.Home, "frmHome_KeyDown", New KeyEventArgs(Keys.F6))
                      End Sub)
         Finally
             GlobalVar.onLine = True
