@@ -146,14 +146,14 @@ Public Class cuEstrazione2
 
         ' Values are sent as zero-padded invariant strings of at least four digits, so 12 becomes
         ' "0012". Longer numbers are not cut.
-        pEstrazione = (String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtPercento.Text)))
-        pEstraz_P = (String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtDif_Massima.Text)))
-        pEstraz_N = (String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtDif_Minima.Text)))
+        pEstrazione = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtPercento.Text))
+        pEstraz_P = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtDif_Massima.Text))
+        pEstraz_N = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtDif_Minima.Text))
 
         ' Time is sent in tenths, so a txtTemp of 45 becomes "0450".
-        tEstraz = (String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", (Val(Me.txtTemp.Text) * 10)))
+        tEstraz = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", (Val(Me.txtTemp.Text) * 10))
 
-        pEstraz_B = (String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtP_Iniziale.Text)))
+        pEstraz_B = String.Format(System.Globalization.CultureInfo.InvariantCulture, "{0:0000}", Val(Me.txtP_Iniziale.Text))
 
         frmHome.StartEstrazione2()
     End Sub
@@ -169,7 +169,7 @@ Public Class cuEstrazione2
         Dim serie1 As New DataVisualization.Charting.Series
         serie1.ChartType = DataVisualization.Charting.SeriesChartType.FastLine
         ' The series restarts with a single point at zero, which empties the previous plot.
-        serie1.Points.AddXY("0", New Object() {"0"})  ' X e Y della Serie 1
+        serie1.Points.AddXY("0", "0")  ' X e Y della Serie 1
         Chart1.Series.Add(serie1)
         Chart1.Series(0).Color = Color.Blue
         Chart1.Series(0).BorderWidth = 3

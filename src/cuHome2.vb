@@ -141,7 +141,7 @@ Public Class cuHome2
             If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
                 ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value
 
-                pEstrazioneP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
+                pEstrazioneP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else
                 ' A missing step is sent as "0000".
                 pEstrazioneP2(Passo) = "0000"
@@ -157,7 +157,7 @@ Public Class cuHome2
                 ' Temperatures are scaled by ten, so a recipe value of 25.5 becomes 255.
                 ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value * 10
 
-                tEstrazioneP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
+                tEstrazioneP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else
                 tEstrazioneP2(Passo) = "0000"
             End If
@@ -236,7 +236,7 @@ Public Class cuHome2
             If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
                 ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value
 
-                pCollaudoP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
+                pCollaudoP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else
                 pCollaudoP2(Passo) = "0000"
             End If
@@ -249,7 +249,7 @@ Public Class cuHome2
             If frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value IsNot DBNull.Value Then
                 ValoreDaConvertire = frmHome.cuRicette1.TubiDataGridView.Item(Colonna, selectedP2).Value * 10
 
-                tCollaudoP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", New Object() {ValoreDaConvertire})
+                tCollaudoP2(Passo) = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0000}", ValoreDaConvertire)
             Else
                 tCollaudoP2(Passo) = "0000"
             End If

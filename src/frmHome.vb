@@ -84,7 +84,7 @@ Public Class frmHome
 
             ' Host Link read: unit 00, command RD, start word 0499, 50 words. The reply is parsed
             ' in comPLC_DataReceived.
-            Comando = ("@00RD04990050")
+            Comando = "@00RD04990050"
             HostLink.CalcoloFCSData(Comando, CheckSum)
 
             ' The frame is command + FCS + "*" + CR LF. WriteLine then appends the port's NewLine
@@ -125,9 +125,7 @@ Public Class frmHome
 
         ' The next WriteLine sends whatever Write_DB left in GlobalVar.CommandString.
         HostLink.Write_DB(Address, DataType, Num)
-        If GlobalVar.onLine = True Then
-            If GlobalVar.onLine Then comPLC.WriteLine(GlobalVar.CommandString)
-        End If
+        If GlobalVar.onLine Then comPLC.WriteLine(GlobalVar.CommandString)
         ' No reply is awaited, and fixed pauses pace the commands. Called from KeyDown, this
         ' sequence blocks the UI thread for the sum of its sleeps, 150 + 250 = 400 ms here.
         System.Threading.Thread.Sleep(150)
@@ -166,9 +164,7 @@ Public Class frmHome
         DataType = "1"
         Num = "1"
         HostLink.Write_DB(Address, DataType, Num)
-        If GlobalVar.onLine = True Then
-            If GlobalVar.onLine Then comPLC.WriteLine(GlobalVar.CommandString)
-        End If
+        If GlobalVar.onLine Then comPLC.WriteLine(GlobalVar.CommandString)
         System.Threading.Thread.Sleep(150)
         GlobalVar.CommandString = "@00WD0552" & Format(1, "0000") & "0000"
         HostLink.CalcoloFCSData(GlobalVar.CommandString, CheckSum)
