@@ -199,8 +199,6 @@ Public Class cuEstrazione
             tentativi = 0
 
         Catch ioerr As IOException
-            Dim messaggio As String
-            messaggio = ioerr.Message
         End Try
     End Sub
     Private Sub salvaRecord()
@@ -218,12 +216,10 @@ Public Class cuEstrazione
                 timeEstrazione = timeEstrazione + 1
             End If
         Catch ioerr As IOException
-            Dim messaggio As String
-            messaggio = ioerr.Message
 
             tentativi = tentativi + 1
-            ' At one tick per 1000 ms, the message appears after 21 consecutive failed writes, and
-            ' then the count restarts.
+            ' A successful write does not reset the count, so the message appears on the 21st
+            ' failure since the start, and then the count restarts.
             If tentativi > 20 Then
 
                 MsgBox("Errore Scrittura File !!!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
