@@ -36,7 +36,8 @@ if [ -n "$DISPLAY" ]; then
 else
     # Mono chiede di massimizzare frmHome, ma openbox non massimizza una finestra senza MaximizeBox: la
     # regola qui sotto la mette almeno in 0,0 (Mono la metterebbe in 22,22, oltre il bordo destro).
-    sed 's|^</applications>|<application title="Pressurizzazione"><position force="yes"><x>0</x><y>0</y></position></application>&|' \
+    # frmHome è TopMost: i MsgBox, che hanno lo stesso titolo, vanno nello stesso strato, sopra di lei.
+    sed 's|^</applications>|<application title="Pressurizzazione"><position force="yes"><x>0</x><y>0</y></position><layer>above</layer></application>&|' \
         /etc/xdg/openbox/rc.xml > "$PROGRAMMA/openbox.xml"
     xvfb-run -a -s "-screen 0 1920x1080x24" bash -c "openbox --config-file $PROGRAMMA/openbox.xml & $COMANDO"
 fi
