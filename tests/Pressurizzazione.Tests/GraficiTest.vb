@@ -17,7 +17,7 @@ Public Class GraficiTest
         Dim Serie = DirectCast(Grafico.Controls.Find("Chart1", True)(0), Chart).Series(0)
         B.Esegui(Sub()
                      GlobalVar.Visualizza_Scheda("Home", 3)
-                     B.Home.GetType().GetMethod("frmHome_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(B.Home, {B.Home, New KeyEventArgs(Keys.F9)})
+                     Banco.Evento(B.Home, "frmHome_KeyDown", New KeyEventArgs(Keys.F9))
                  End Sub)
         Assert.True(Grafico.Visible)
         Assert.Contains("Estr_GR0001_010126_1200.csv", Elenco.Items.Cast(Of String)())
